@@ -29,7 +29,7 @@ Partial Public Class frmConfig
     ''' The source tab comes from TabControl1.SelectedIndex, not from sender. Whichever listed
     ''' button is clicked, the values copied are those of the tab on show.
     ''' </summary>
-    Private Sub ButtonA2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonA2.Click, ButtonB2.Click, ButtonC2.Click, ButtonD2.Click, ButtonE2.Click
+    Private Sub ButtonA2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonA2.Click, ButtonB2.Click, ButtonC2.Click, ButtonD2.Click, ButtonE2.Click, ButtonF2.Click
         ' Index 0 to 5 maps to tab A to F. Any other index, such as -1 with no tab selected,
         ' matches no case, so nothing is copied but the save below still runs.
         Select Case TabControl1.SelectedIndex
