@@ -24,6 +24,15 @@ Partial Public Class frmConfig
         Me.Close()
     End Sub
 
+    ''' <summary>
+    ''' KeyPreview is set, so Esc reaches the form from any control and closes it as Button1 does.
+    ''' </summary>
+    Private Sub frmConfig_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+        If e.KeyCode = System.Windows.Forms.Keys.Escape Then
+            Me.Close()
+        End If
+    End Sub
+
 #Region "设置本页参数给所有的页面"
     ''' <summary>
     ''' The source tab comes from TabControl1.SelectedIndex, not from sender. Whichever listed
