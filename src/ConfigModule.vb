@@ -65,10 +65,9 @@ End Class
 
             Try
                 ' select the endpoint node and read the attribute named by Key
-                Dim s As XmlElement = CType(node.SelectSingleNode("//endpoint"), XmlElement)
-                ' The leading // searches the whole document, so the first endpoint anywhere is
-                ' read. A missing attribute gives an empty string, while a missing endpoint gives
-                ' Nothing.
+                Dim s As XmlElement = CType(node.SelectSingleNode("endpoint"), XmlElement)
+                ' The first endpoint under client is read. A missing attribute gives an empty
+                ' string, while a missing endpoint gives Nothing.
                 If (Not s Is Nothing) Then
                     Return s.GetAttribute(Key)
                 Else
@@ -93,7 +92,7 @@ End Class
 
             Try
                 ' select the endpoint node
-                Dim s As XmlElement = CType(node.SelectSingleNode("//endpoint"), XmlElement)
+                Dim s As XmlElement = CType(node.SelectSingleNode("endpoint"), XmlElement)
                 ' When there is no endpoint, a new add element carrying the attribute is appended
                 ' under client and saved.
                 If Not s Is Nothing Then
@@ -129,7 +128,7 @@ End Class
             ' makes the expression invalid, and the Catch then returns Nothing.
             Try
                 ' new code to select a node with attribute key=TheKeyIWant and read its value
-                Dim s As XmlElement = CType(node.SelectSingleNode("//add[@key='" + Key + "']"), XmlElement)
+                Dim s As XmlElement = CType(node.SelectSingleNode("add[@key='" + Key + "']"), XmlElement)
                 If (Not s Is Nothing) Then
                     Return s.GetAttribute("value")
                 Else
@@ -155,7 +154,7 @@ End Class
 
             Try
                 ' new code to select a node with attribute key=TheKeyIWant
-                Dim s As XmlElement = CType(node.SelectSingleNode("//add[@key='" + Key + "']"), XmlElement)
+                Dim s As XmlElement = CType(node.SelectSingleNode("add[@key='" + Key + "']"), XmlElement)
                 ' An existing entry keeps its place and only its value changes. Otherwise a new
                 ' add element with key and value goes at the end of appSettings.
                 If (Not s Is Nothing) Then
@@ -202,16 +201,15 @@ End Class
 
                 ' new code to select the appSettings node
                 Me.node = cfgDoc.SelectSingleNode("//appSettings")
-                ' A missing section, a key with no matching add element, or a match that is not a
-                ' direct child of appSettings all raise inside the Try. The method then returns
-                ' False and the file is not rewritten.
+                ' A missing section or a key with no matching add element in appSettings raises
+                ' inside the Try. The method then returns False and the file is not rewritten.
                 If (node Is Nothing) Then
                     Throw New InvalidOperationException("appSettings section not found")
                 End If
 
                 ' new code to delete a node in the appSettings
                 ' node by node 
-                node.RemoveChild(node.SelectSingleNode("//add[@key='" + _
+                node.RemoveChild(node.SelectSingleNode("add[@key='" + _
                                     elementKey + "']"))
 
                 ' Save the config file. This is what writes

@@ -18,6 +18,21 @@ Public Class ConfigModuleTests
     End Sub
 
     <Fact>
+    Public Sub AnotherSectionsAddAndEndpointAreLeftAlone()
+        WriteConfig(config, "http://old/", "k", "v")
+        File.WriteAllText(config, File.ReadAllText(config).Replace("<configuration>", "<configuration><printSettings><add key=""k"" value=""p"" /></printSettings>") _
+                          .Replace("<system.serviceModel>", "<system.serviceModel><services><service><endpoint address=""http://svc/"" /></service></services>"))
+        Assert.Equal({"v", "http://old/"}, {ConfigModule.GetConfigValue(config, "k", False), ConfigModule.GetConfigValue(config, "address", True)})
+        Assert.True(ConfigModule.SetConfigValue(config, "k", "w", False))
+        Assert.True(ConfigModule.SetConfigValue(config, "address", "http://new/", True))
+        Assert.Equal({"w", "http://new/"}, {Setting(config, "k"), Address(config)})
+        Assert.True(ConfigModule.RemoveElement(config, "k"))
+        Assert.Null(Setting(config, "k"))
+        Assert.Contains("<add key=""k"" value=""p"" />", File.ReadAllText(config))
+        Assert.Contains("<endpoint address=""http://svc/"" />", File.ReadAllText(config))
+    End Sub
+
+    <Fact>
     Public Sub MissingSectionsThrowFromGetAndSet()
         File.WriteAllText(config, "<configuration />")
         Assert.Throws(Of InvalidOperationException)(Function() ConfigModule.GetConfigValue(config, "k", False))
