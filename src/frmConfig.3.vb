@@ -10,8 +10,8 @@ Partial Public Class frmConfig
     ''' or null leaves its control unchanged.
     ''' </summary>
     Private Sub LoadCofigFile()
-        ' Any error ends the whole load without a message. Controls for later keys and later
-        ' applications keep whatever they held before.
+        ' Any error ends the whole load with a message naming the file. Controls for later keys
+        ' and later applications keep whatever they held before.
         On Error GoTo ErrorHandler
 
         Dim objValue As Object
@@ -365,6 +365,7 @@ Partial Public Class frmConfig
         End If
         Exit Sub
 ErrorHandler:
+        MsgBox(strFilePath & vbCrLf & "参数读取失败！", MsgBoxStyle.Exclamation, "错误")
         Err.Clear()
     End Sub
 #End Region
@@ -375,9 +376,9 @@ ErrorHandler:
     ''' configuration files. It then lists what was written in one message box.
     ''' </summary>
     Private Function SaveConfig(ByVal p_intAppID As Integer) As Boolean
-        ' An error in any SetConfigValue call jumps straight out. Keys and applications already
-        ' written stay written, nothing after them is written, no message appears and
-        ' m_blnUpdateFlag is not set.
+        ' An error or a False result of any SetConfigValue call jumps straight out. Keys and
+        ' applications already written stay written, nothing after them is written, a message
+        ' names the file that failed and m_blnUpdateFlag is not set.
         On Error GoTo ErrorHandler
 
         Dim strMsg As String = ""
@@ -390,34 +391,34 @@ ErrorHandler:
         ' even when 0 is passed.
         If (p_intAppID = 0 Or p_intAppID = 1) And ButtonA1.Enabled = True Then
             strFilePath = m_strFilePath & m_strFileName1
-            SetConfigValue(strFilePath, "LocalServerIP", TextBoxA1.Text, False)
-            SetConfigValue(strFilePath, "SERVER_DBPSW", TextBoxA2.Text, False)
-            SetConfigValue(strFilePath, "ChainNo", TextBoxA4.Text, False)
+            If Not SetConfigValue(strFilePath, "LocalServerIP", TextBoxA1.Text, False) Then GoTo ErrorHandler
+            If Not SetConfigValue(strFilePath, "SERVER_DBPSW", TextBoxA2.Text, False) Then GoTo ErrorHandler
+            If Not SetConfigValue(strFilePath, "ChainNo", TextBoxA4.Text, False) Then GoTo ErrorHandler
             ' Written as "0" for the first radio and "1" otherwise, which is the only pair the
             ' load distinguishes.
             If RadioA1.Checked Then
-                SetConfigValue(strFilePath, "intDataSourceType", "0", False)
+                If Not SetConfigValue(strFilePath, "intDataSourceType", "0", False) Then GoTo ErrorHandler
             Else
-                SetConfigValue(strFilePath, "intDataSourceType", "1", False)
+                If Not SetConfigValue(strFilePath, "intDataSourceType", "1", False) Then GoTo ErrorHandler
             End If
             strTemp = Trim(TextBoxA3.Text)
             ' Trimmed on save as on load, so surrounding spaces never reach the file.
-            SetConfigValue(strFilePath, "address", strTemp, True)
+            If Not SetConfigValue(strFilePath, "address", strTemp, True) Then GoTo ErrorHandler
             strMsg = strMsg & "1.酒店管理系统参数保存成功！" & vbCrLf
         End If
         If (p_intAppID = 0 Or p_intAppID = 2) And ButtonB1.Enabled = True Then
             strFilePath = m_strFilePath & m_strFileName2
-            SetConfigValue(strFilePath, "LocalServerIP", TextBoxB1.Text, False)
-            SetConfigValue(strFilePath, "SERVER_DBPSW", TextBoxB2.Text, False)
-            SetConfigValue(strFilePath, "ChainNo", TextBoxB4.Text, False)
-            SetConfigValue(strFilePath, "ChainName", TextBoxB5.Text, False)
+            If Not SetConfigValue(strFilePath, "LocalServerIP", TextBoxB1.Text, False) Then GoTo ErrorHandler
+            If Not SetConfigValue(strFilePath, "SERVER_DBPSW", TextBoxB2.Text, False) Then GoTo ErrorHandler
+            If Not SetConfigValue(strFilePath, "ChainNo", TextBoxB4.Text, False) Then GoTo ErrorHandler
+            If Not SetConfigValue(strFilePath, "ChainName", TextBoxB5.Text, False) Then GoTo ErrorHandler
             If RadioB1.Checked Then
-                SetConfigValue(strFilePath, "intDataSourceType", "0", False)
+                If Not SetConfigValue(strFilePath, "intDataSourceType", "0", False) Then GoTo ErrorHandler
             Else
-                SetConfigValue(strFilePath, "intDataSourceType", "1", False)
+                If Not SetConfigValue(strFilePath, "intDataSourceType", "1", False) Then GoTo ErrorHandler
             End If
             strTemp = Trim(TextBoxB3.Text)
-            SetConfigValue(strFilePath, "address", strTemp, True)
+            If Not SetConfigValue(strFilePath, "address", strTemp, True) Then GoTo ErrorHandler
             strMsg = strMsg & "2.会员管理系统参数保存成功！" & vbCrLf
         End If
         If (p_intAppID = 0 Or p_intAppID = 3) And ButtonC1.Enabled = True Then
@@ -428,72 +429,72 @@ ErrorHandler:
             Else
                 strFilePath = m_strFilePath & "VIPLibIF\" & m_strFileName3
             End If
-            SetConfigValue(strFilePath, "LocalServerIP", TextBoxC1.Text, False)
-            SetConfigValue(strFilePath, "SERVER_DBPSW", TextBoxC2.Text, False)
-            SetConfigValue(strFilePath, "ChainNo", TextBoxC4.Text, False)
-            SetConfigValue(strFilePath, "ChainName", TextBoxC5.Text, False)
+            If Not SetConfigValue(strFilePath, "LocalServerIP", TextBoxC1.Text, False) Then GoTo ErrorHandler
+            If Not SetConfigValue(strFilePath, "SERVER_DBPSW", TextBoxC2.Text, False) Then GoTo ErrorHandler
+            If Not SetConfigValue(strFilePath, "ChainNo", TextBoxC4.Text, False) Then GoTo ErrorHandler
+            If Not SetConfigValue(strFilePath, "ChainName", TextBoxC5.Text, False) Then GoTo ErrorHandler
             If RadioC1.Checked Then
-                SetConfigValue(strFilePath, "intDataSourceType", "0", False)
+                If Not SetConfigValue(strFilePath, "intDataSourceType", "0", False) Then GoTo ErrorHandler
             Else
-                SetConfigValue(strFilePath, "intDataSourceType", "1", False)
+                If Not SetConfigValue(strFilePath, "intDataSourceType", "1", False) Then GoTo ErrorHandler
             End If
             strTemp = Trim(TextBoxC3.Text)
-            SetConfigValue(strFilePath, "address", strTemp, True)
+            If Not SetConfigValue(strFilePath, "address", strTemp, True) Then GoTo ErrorHandler
             strMsg = strMsg & "3.会员接口系统参数保存成功！" & vbCrLf
         End If
         If (p_intAppID = 0 Or p_intAppID = 4) And ButtonD1.Enabled = True Then
             strFilePath = m_strFilePath & m_strFileName4
-            SetConfigValue(strFilePath, "LocalServerIP", TextBoxD1.Text, False)
-            SetConfigValue(strFilePath, "SERVER_DBPSW", TextBoxD2.Text, False)
-            SetConfigValue(strFilePath, "ChainNo", TextBoxD4.Text, False)
+            If Not SetConfigValue(strFilePath, "LocalServerIP", TextBoxD1.Text, False) Then GoTo ErrorHandler
+            If Not SetConfigValue(strFilePath, "SERVER_DBPSW", TextBoxD2.Text, False) Then GoTo ErrorHandler
+            If Not SetConfigValue(strFilePath, "ChainNo", TextBoxD4.Text, False) Then GoTo ErrorHandler
 
             If RadioD1.Checked Then
-                SetConfigValue(strFilePath, "intDataSourceType", "0", False)
+                If Not SetConfigValue(strFilePath, "intDataSourceType", "0", False) Then GoTo ErrorHandler
             Else
-                SetConfigValue(strFilePath, "intDataSourceType", "1", False)
+                If Not SetConfigValue(strFilePath, "intDataSourceType", "1", False) Then GoTo ErrorHandler
             End If
             ' Stored as "1" or "0" to match the test in LoadCofigFile.
             If CheckBoxD1.Checked Then
-                SetConfigValue(strFilePath, "blnLoadCanSelChain", "1", False)
+                If Not SetConfigValue(strFilePath, "blnLoadCanSelChain", "1", False) Then GoTo ErrorHandler
             Else
-                SetConfigValue(strFilePath, "blnLoadCanSelChain", "0", False)
+                If Not SetConfigValue(strFilePath, "blnLoadCanSelChain", "0", False) Then GoTo ErrorHandler
             End If
 
             strTemp = Trim(TextBoxD3.Text)
-            SetConfigValue(strFilePath, "address", strTemp, True)
+            If Not SetConfigValue(strFilePath, "address", strTemp, True) Then GoTo ErrorHandler
             strMsg = strMsg & "4.集团查询系统参数保存成功！" & vbCrLf
         End If
         If (p_intAppID = 0 Or p_intAppID = 5) And ButtonE1.Enabled = True Then
             strFilePath = m_strFilePath & m_strFileName5
-            SetConfigValue(strFilePath, "LocalServerIP", TextBoxE1.Text, False)
-            SetConfigValue(strFilePath, "SERVER_DBPSW", TextBoxE2.Text, False)
-            SetConfigValue(strFilePath, "ChainNo", TextBoxE4.Text, False)
+            If Not SetConfigValue(strFilePath, "LocalServerIP", TextBoxE1.Text, False) Then GoTo ErrorHandler
+            If Not SetConfigValue(strFilePath, "SERVER_DBPSW", TextBoxE2.Text, False) Then GoTo ErrorHandler
+            If Not SetConfigValue(strFilePath, "ChainNo", TextBoxE4.Text, False) Then GoTo ErrorHandler
 
             If RadioE1.Checked Then
-                SetConfigValue(strFilePath, "intDataSourceType", "0", False)
+                If Not SetConfigValue(strFilePath, "intDataSourceType", "0", False) Then GoTo ErrorHandler
             Else
-                SetConfigValue(strFilePath, "intDataSourceType", "1", False)
+                If Not SetConfigValue(strFilePath, "intDataSourceType", "1", False) Then GoTo ErrorHandler
             End If
 
             strTemp = Trim(TextBoxE3.Text)
-            SetConfigValue(strFilePath, "address", strTemp, True)
+            If Not SetConfigValue(strFilePath, "address", strTemp, True) Then GoTo ErrorHandler
             strMsg = strMsg & "5.部门营业系统参数保存成功！" & vbCrLf
         End If
         If (p_intAppID = 0 Or p_intAppID = 6) And ButtonF1.Enabled = True Then
             strFilePath = m_strFilePath & m_strFileName6
-            SetConfigValue(strFilePath, "LocalServerIP", TextBoxF1.Text, False)
+            If Not SetConfigValue(strFilePath, "LocalServerIP", TextBoxF1.Text, False) Then GoTo ErrorHandler
             ' These key names must stay equal to the ones LoadCofigFile reads for the sixth
             ' application. If only one side changes, the saved value is never shown again.
-            SetConfigValue(strFilePath, "ServerDBPswd", TextBoxF2.Text, False)
-            SetConfigValue(strFilePath, "LocalChainNo", TextBoxF4.Text, False)
+            If Not SetConfigValue(strFilePath, "ServerDBPswd", TextBoxF2.Text, False) Then GoTo ErrorHandler
+            If Not SetConfigValue(strFilePath, "LocalChainNo", TextBoxF4.Text, False) Then GoTo ErrorHandler
             If RadioF1.Checked Then
-                SetConfigValue(strFilePath, "intDataSourceType", "0", False)
+                If Not SetConfigValue(strFilePath, "intDataSourceType", "0", False) Then GoTo ErrorHandler
             Else
-                SetConfigValue(strFilePath, "intDataSourceType", "1", False)
+                If Not SetConfigValue(strFilePath, "intDataSourceType", "1", False) Then GoTo ErrorHandler
             End If
 
             strTemp = Trim(TextBoxF3.Text)
-            SetConfigValue(strFilePath, "address", strTemp, True)
+            If Not SetConfigValue(strFilePath, "address", strTemp, True) Then GoTo ErrorHandler
             strMsg = strMsg & "6.分单打印系统参数保存成功！" & vbCrLf
         End If
         ' The message appears only when at least one enabled section ran to its end. Each section
@@ -505,6 +506,7 @@ ErrorHandler:
         End If
         Exit Function
 ErrorHandler:
+        MsgBox(strMsg & strFilePath & vbCrLf & "参数保存失败！", MsgBoxStyle.Exclamation, "错误")
         Err.Clear()
     End Function
 #End Region

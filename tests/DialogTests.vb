@@ -104,6 +104,16 @@ Public Class DialogTests
     End Sub
 
     <Fact>
+    Public Sub AFailedSaveSaysSoAndShowConfigReturnsFalse()
+        Dim config As String = FileOf("HRGPReport.exe.Config")
+        WriteConfig(config, Nothing, "LocalServerIP", "old")
+        Dim saved As Boolean = driver.Run(folder, 4, Sub(d) Find(d, "TextBoxD1", "").Text = "host", driver.Click("ButtonD1"))
+        Assert.False(saved)
+        Dim shown As String = folder & "\HRGPReport.exe.Config" & vbCrLf
+        Assert.Equal({"错误:" & shown & "参数读取失败！", "错误:" & shown & "参数保存失败！"}, driver.Messages)
+    End Sub
+
+    <Fact>
     Public Sub ApplyAllFromTab6CopiesItOntoTheOtherEnabledTabsAndSavesThemAll()
         Dim hotel As String = FileOf("HotelRoomT6.exe.Config")
         Dim print As String = FileOf("TDepartPrint.exe.Config")
