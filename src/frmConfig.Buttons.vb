@@ -8,7 +8,7 @@ Partial Public Class frmConfig
     Private Sub RadioF2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioF2.CheckedChanged
         ' The guard comes before the toggle, so the group boxes are not touched at all while the
         ' flag is set.
-        If m_blnIsFristRef Then Exit Sub
+        If m_blnIsFirstRef Then Exit Sub
         ' RadioF2 checked enables GroupBoxF3 and disables GroupBoxF2. Otherwise it is the reverse,
         ' so the two boxes are never enabled together.
         If RadioF2.Checked Then
@@ -89,7 +89,7 @@ Partial Public Class frmConfig
                     TextBoxF4.Text = TextBoxA4.Text
                     RadioF1.Checked = RadioA1.Checked
                     ' A change here raises RadioF2_CheckedChanged, which re-toggles GroupBoxF2 and
-                    ' GroupBoxF3 unless m_blnIsFristRef is set.
+                    ' GroupBoxF3 unless m_blnIsFirstRef is set.
                     RadioF2.Checked = RadioA2.Checked
                 End If
             ' Cases 1 to 5 repeat case 0 with tabs B to F as the source. Each case skips only its

@@ -13,17 +13,17 @@ Partial Public Class frmConfig
         End If
         ' This check also appends the trailing backslash to m_strFilePath, so anything after it
         ' sees the completed folder path.
-        GetCofigFileExisit()
-        LoadCofigFile()
+        GetConfigFileExist()
+        LoadConfigFile()
         ' Both flags are cleared only after loading, so the initial fill leaves them False.
-        m_blnIsFristRef = False
+        m_blnIsFirstRef = False
         m_blnUpdateFlag = False
         Exit Sub
 err_proc:
         Err.Clear()
     End Sub
 
-    Private Sub GetCofigFileExisit()
+    Private Sub GetConfigFileExist()
         ' If m_strFilePath is Nothing, reading Length raises and the handler exits, leaving every
         ' section in its designer state; an error partway leaves later sections unchanged.
         On Error GoTo err_proc2

@@ -4,12 +4,12 @@ Option Explicit On
 Partial Public Class frmConfig
     Inherits System.Windows.Forms.Form
 
-#Region "Load Cofig File"
+#Region "Load Config File"
     ''' <summary>
     ''' Fills each enabled application's controls from its configuration file. A key that is absent
     ''' or null leaves its control unchanged.
     ''' </summary>
-    Private Sub LoadCofigFile()
+    Private Sub LoadConfigFile()
         ' Any error ends the whole load with a message naming the file. Controls for later keys
         ' and later applications keep whatever they held before.
         On Error GoTo ErrorHandler
@@ -76,7 +76,7 @@ Partial Public Class frmConfig
                 End If
             End If
             ' Set the groups here rather than through the radio events, because those handlers
-            ' return early while m_blnIsFristRef is set. The second group goes with the first
+            ' return early while m_blnIsFirstRef is set. The second group goes with the first
             ' radio and the third group with the second.
             If RadioA1.Checked Then
                 GroupBoxA2.Enabled = True
@@ -422,7 +422,7 @@ ErrorHandler:
             strMsg = strMsg & "2.会员管理系统参数保存成功！" & vbCrLf
         End If
         If (p_intAppID = 0 Or p_intAppID = 3) And ButtonC1.Enabled = True Then
-            ' This must match the path rule in LoadCofigFile, or the values are written to a
+            ' This must match the path rule in LoadConfigFile, or the values are written to a
             ' different file than the one they were read from.
             If m_intAppId = 3 Then
                 strFilePath = m_strFilePath & m_strFileName3
@@ -453,7 +453,7 @@ ErrorHandler:
             Else
                 If Not SetConfigValue(strFilePath, "intDataSourceType", "1", False) Then GoTo ErrorHandler
             End If
-            ' Stored as "1" or "0" to match the test in LoadCofigFile.
+            ' Stored as "1" or "0" to match the test in LoadConfigFile.
             If CheckBoxD1.Checked Then
                 If Not SetConfigValue(strFilePath, "blnLoadCanSelChain", "1", False) Then GoTo ErrorHandler
             Else
@@ -483,7 +483,7 @@ ErrorHandler:
         If (p_intAppID = 0 Or p_intAppID = 6) And ButtonF1.Enabled = True Then
             strFilePath = m_strFilePath & m_strFileName6
             If Not SetConfigValue(strFilePath, "LocalServerIP", TextBoxF1.Text, False) Then GoTo ErrorHandler
-            ' These key names must stay equal to the ones LoadCofigFile reads for the sixth
+            ' These key names must stay equal to the ones LoadConfigFile reads for the sixth
             ' application. If only one side changes, the saved value is never shown again.
             If Not SetConfigValue(strFilePath, "ServerDBPswd", TextBoxF2.Text, False) Then GoTo ErrorHandler
             If Not SetConfigValue(strFilePath, "LocalChainNo", TextBoxF4.Text, False) Then GoTo ErrorHandler
@@ -514,9 +514,9 @@ ErrorHandler:
     '控件事件
 #Region "Control Events"
     Private Sub RadioA1_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles RadioA1.CheckedChanged
-        ' While m_blnIsFristRef is set, changes made by loading must not toggle the groups.
-        ' LoadCofigFile sets them itself after filling each section.
-        If m_blnIsFristRef Then Exit Sub
+        ' While m_blnIsFirstRef is set, changes made by loading must not toggle the groups.
+        ' LoadConfigFile sets them itself after filling each section.
+        If m_blnIsFirstRef Then Exit Sub
         If RadioA1.Checked Then
             GroupBoxA2.Enabled = True
             GroupBoxA3.Enabled = False
@@ -530,7 +530,7 @@ ErrorHandler:
     ''' the groups consistent.
     ''' </summary>
     Private Sub RadioA2_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles RadioA2.CheckedChanged
-        If m_blnIsFristRef Then Exit Sub
+        If m_blnIsFirstRef Then Exit Sub
         If RadioA2.Checked Then
             GroupBoxA3.Enabled = True
             GroupBoxA2.Enabled = False
@@ -541,7 +541,7 @@ ErrorHandler:
     End Sub
 
     Private Sub RadioB1_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles RadioB1.CheckedChanged
-        If m_blnIsFristRef Then Exit Sub
+        If m_blnIsFirstRef Then Exit Sub
         If RadioB1.Checked Then
             GroupBoxB2.Enabled = True
             GroupBoxB3.Enabled = False
@@ -551,7 +551,7 @@ ErrorHandler:
         End If
     End Sub
     Private Sub RadioB2_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles RadioB2.CheckedChanged
-        If m_blnIsFristRef Then Exit Sub
+        If m_blnIsFirstRef Then Exit Sub
         If RadioB2.Checked Then
             GroupBoxB3.Enabled = True
             GroupBoxB2.Enabled = False
@@ -561,7 +561,7 @@ ErrorHandler:
         End If
     End Sub
     Private Sub RadioC1_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles RadioC1.CheckedChanged
-        If m_blnIsFristRef Then Exit Sub
+        If m_blnIsFirstRef Then Exit Sub
         If RadioC1.Checked Then
             GroupBoxC2.Enabled = True
             GroupBoxC3.Enabled = False
@@ -571,7 +571,7 @@ ErrorHandler:
         End If
     End Sub
     Private Sub RadioC2_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles RadioC2.CheckedChanged
-        If m_blnIsFristRef Then Exit Sub
+        If m_blnIsFirstRef Then Exit Sub
         If RadioC2.Checked Then
             GroupBoxC3.Enabled = True
             GroupBoxC2.Enabled = False
@@ -582,7 +582,7 @@ ErrorHandler:
     End Sub
 
     Private Sub RadioD1_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles RadioD1.CheckedChanged
-        If m_blnIsFristRef Then Exit Sub
+        If m_blnIsFirstRef Then Exit Sub
         If RadioD1.Checked Then
             GroupBoxD2.Enabled = True
             GroupBoxD3.Enabled = False
@@ -592,7 +592,7 @@ ErrorHandler:
         End If
     End Sub
     Private Sub RadioD2_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles RadioD2.CheckedChanged
-        If m_blnIsFristRef Then Exit Sub
+        If m_blnIsFirstRef Then Exit Sub
         If RadioD2.Checked Then
             GroupBoxD3.Enabled = True
             GroupBoxD2.Enabled = False
@@ -603,7 +603,7 @@ ErrorHandler:
     End Sub
 
     Private Sub RadioE1_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles RadioE1.CheckedChanged
-        If m_blnIsFristRef Then Exit Sub
+        If m_blnIsFirstRef Then Exit Sub
         If RadioE1.Checked Then
             GroupBoxE2.Enabled = True
             GroupBoxE3.Enabled = False
@@ -613,7 +613,7 @@ ErrorHandler:
         End If
     End Sub
     Private Sub RadioE2_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles RadioE2.CheckedChanged
-        If m_blnIsFristRef Then Exit Sub
+        If m_blnIsFirstRef Then Exit Sub
         If RadioE2.Checked Then
             GroupBoxE3.Enabled = True
             GroupBoxE2.Enabled = False
@@ -627,7 +627,7 @@ ErrorHandler:
     ''' the sixth application.
     ''' </summary>
     Private Sub RadioF1_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles RadioF1.CheckedChanged
-        If m_blnIsFristRef Then Exit Sub
+        If m_blnIsFirstRef Then Exit Sub
         If RadioF1.Checked Then
             GroupBoxF2.Enabled = True
             GroupBoxF3.Enabled = False

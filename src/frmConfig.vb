@@ -181,6 +181,6 @@ Partial Public Class frmConfig
     ''' <summary>
     ''' Unlike the public flag, this one starts as True.
     ''' </summary>
-    Dim m_blnIsFristRef As Boolean = True
+    Dim m_blnIsFirstRef As Boolean = True
 
 End Class
