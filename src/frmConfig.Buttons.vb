@@ -341,7 +341,7 @@ Partial Public Class frmConfig
     Private Sub ButtonA0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonA0.Click
         ' Any error here, including one from MsgBox, skips the rest and is swallowed without a
         ' message.
-        On Error GoTo L0
+        On Error GoTo ErrHandler
         ' The backup is copied over the live config file. Failure shows a message asking the user
         ' to confirm the hotel software has exited, because FileCopy raises an error on a file
         ' that is open.
@@ -351,7 +351,7 @@ Partial Public Class frmConfig
             MsgBox("修复酒店软件配置文件失败！请确认是否已退出酒店软件！", MsgBoxStyle.Exclamation, "错误")
         End If
         Exit Sub
-L0:
+ErrHandler:
         Err.Clear()
     End Sub
 
@@ -362,17 +362,17 @@ L0:
     ''' destination, or a bad path all give False and no exception.
     ''' </summary>
     Private Function CopyFileToFile(ByVal p_strFileName1 As String, ByVal p_strFileName2 As String) As Boolean
-        On Error GoTo L0
+        On Error GoTo ErrHandler
 
-        ' The result is set to False before the copy, so an error that jumps to L0 leaves False as
-        ' the return value.
+        ' The result is set to False before the copy, so an error that jumps to ErrHandler leaves
+        ' False as the return value.
         CopyFileToFile = False
         FileCopy(p_strFileName1, p_strFileName2)
         ' This is reached only when FileCopy did not raise an error.
         CopyFileToFile = True
 
         Exit Function
-L0:
+ErrHandler:
         ' The error is cleared so that the caller's Err object does not still carry it after a
         ' False return.
         Err.Clear()
