@@ -284,9 +284,7 @@ Public Module ConfigModule
     ''' This check neither uses nor changes docName.
     ''' </summary>
     Function FindConfigFile(ByVal p_strFile As String) As Boolean
-        Dim m_success As Boolean
-        m_success = Config.FindConfigFileName(p_strFile)
-        Return m_success
+        Return Config.FindConfigFileName(p_strFile)
 
     End Function
 End Module
